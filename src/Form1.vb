@@ -15,7 +15,7 @@ Public Class Form1
         'Verzeichnis Thumbnails ...
         If My.Settings.DestinationFolder = Nothing Then
             ' Appended directly, so the base path must end with a separator.
-            txtDestinationFolder.Text = AppDomain.CurrentDomain.BaseDirectory & "Thumbnails\"
+            txtDestinationFolder.Text = AppDomain.CurrentDomain.BaseDirectory & "Thumbnails" & IO.Path.DirectorySeparatorChar
         Else
             txtDestinationFolder.Text = My.Settings.DestinationFolder
         End If
@@ -113,9 +113,9 @@ Public Class Form1
         vr.SelectedPath = My.Computer.FileSystem.SpecialDirectories.Desktop
 
         If vr.ShowDialog() = DialogResult.OK Then
-            txtSourceFolder.Text = vr.SelectedPath & "\"
+            txtSourceFolder.Text = vr.SelectedPath & IO.Path.DirectorySeparatorChar
             ' Picking a source always resets the target to its Thumbnails subfolder.
-            txtDestinationFolder.Text = vr.SelectedPath & "\Thumbnails\"
+            txtDestinationFolder.Text = vr.SelectedPath & IO.Path.DirectorySeparatorChar & "Thumbnails" & IO.Path.DirectorySeparatorChar
         End If
 
     End Sub

@@ -1,6 +1,6 @@
 Partial Public NotInheritable Class frmAbout
 
-    Private Sub OKButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OKButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OKButton.Click
         Me.Close()
     End Sub
 
