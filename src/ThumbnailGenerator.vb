@@ -39,64 +39,70 @@ Public Class ThumbnailGenerator
 
                     ' Quellbild laden
                     myImg = New Bitmap(pathFile)
+                    myImgRect = Nothing
+                    Dim newGraphics As Graphics = Nothing
+                    Try
 
-                    ' Square pictures take the Else branch, and both edges become
-                    ' maxLateralLength.
-                    If myImg.Width > myImg.Height Then
-                        NewX = maxLateralLength
-                        ' The "/" gives a Double that is rounded back to Integer, e.g. edge 200 on
-                        ' a 1000x667 picture gives 200 * 667 / 1000 = 133.4, so 133. The product
-                        ' maxLateralLength * Height must fit in an Integer.
-                        NewY = maxLateralLength * myImg.Height / myImg.Width
-                    Else
-                        NewY = maxLateralLength
-                        NewX = maxLateralLength * myImg.Width / myImg.Height
-                    End If
-                    ' Neues Bild anlegen
-                    myImgRect = New Bitmap(NewX, NewY)
+                        ' Square pictures take the Else branch, and both edges become
+                        ' maxLateralLength.
+                        If myImg.Width > myImg.Height Then
+                            NewX = maxLateralLength
+                            ' The "/" gives a Double that is rounded back to Integer, e.g. edge 200 on
+                            ' a 1000x667 picture gives 200 * 667 / 1000 = 133.4, so 133. The product
+                            ' maxLateralLength * Height must fit in an Integer.
+                            NewY = maxLateralLength * myImg.Height / myImg.Width
+                        Else
+                            NewY = maxLateralLength
+                            NewX = maxLateralLength * myImg.Width / myImg.Height
+                        End If
+                        ' Neues Bild anlegen
+                        myImgRect = New Bitmap(NewX, NewY)
 
-                    Dim newGraphics As Graphics = Graphics.FromImage(myImgRect)
+                        newGraphics = Graphics.FromImage(myImgRect)
 
-                    ' Only values 0 to 3 draw the picture. Any other value still saves and counts
-                    ' the empty bitmap.
-                    Select Case Skalierung
-                        Case 0
-                            ' Skaliere das Bild mit Interpolierungs-Typ
-                            newGraphics.InterpolationMode = Drawing2D.InterpolationMode.Bilinear
-                            newGraphics.DrawImage(myImg, New Rectangle(0, 0, NewX, NewY), New Rectangle(0, 0, myImg.Width, myImg.Height), GraphicsUnit.Pixel)
-                            ' Clean up
-                            newGraphics.Dispose()
-                        Case 1
-                            ' Skaliere das Bild mit Interpolierungs-Typ
-                            newGraphics.InterpolationMode = Drawing2D.InterpolationMode.Bicubic
-                            newGraphics.DrawImage(myImg, New Rectangle(0, 0, NewX, NewY), New Rectangle(0, 0, myImg.Width, myImg.Height), GraphicsUnit.Pixel)
-                            ' Clean up
-                            newGraphics.Dispose()
-                        Case 2
-                            ' Skaliere das Bild mit Interpolierungs-Typ
-                            newGraphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBilinear
-                            newGraphics.DrawImage(myImg, New Rectangle(0, 0, NewX, NewY), New Rectangle(0, 0, myImg.Width, myImg.Height), GraphicsUnit.Pixel)
-                            ' Clean up
-                            newGraphics.Dispose()
-                        Case 3
-                            ' Skaliere das Bild mit Interpolierungs-Typ
-                            newGraphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
-                            newGraphics.DrawImage(myImg, New Rectangle(0, 0, NewX, NewY), New Rectangle(0, 0, myImg.Width, myImg.Height), GraphicsUnit.Pixel)
-                            ' Clean up
-                            newGraphics.Dispose()
-                    End Select
+                        ' Only values 0 to 3 draw the picture. Any other value still saves and counts
+                        ' the empty bitmap.
+                        Select Case Skalierung
+                            Case 0
+                                ' Skaliere das Bild mit Interpolierungs-Typ
+                                newGraphics.InterpolationMode = Drawing2D.InterpolationMode.Bilinear
+                                newGraphics.DrawImage(myImg, New Rectangle(0, 0, NewX, NewY), New Rectangle(0, 0, myImg.Width, myImg.Height), GraphicsUnit.Pixel)
+                                ' Clean up
+                                newGraphics.Dispose()
+                            Case 1
+                                ' Skaliere das Bild mit Interpolierungs-Typ
+                                newGraphics.InterpolationMode = Drawing2D.InterpolationMode.Bicubic
+                                newGraphics.DrawImage(myImg, New Rectangle(0, 0, NewX, NewY), New Rectangle(0, 0, myImg.Width, myImg.Height), GraphicsUnit.Pixel)
+                                ' Clean up
+                                newGraphics.Dispose()
+                            Case 2
+                                ' Skaliere das Bild mit Interpolierungs-Typ
+                                newGraphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBilinear
+                                newGraphics.DrawImage(myImg, New Rectangle(0, 0, NewX, NewY), New Rectangle(0, 0, myImg.Width, myImg.Height), GraphicsUnit.Pixel)
+                                ' Clean up
+                                newGraphics.Dispose()
+                            Case 3
+                                ' Skaliere das Bild mit Interpolierungs-Typ
+                                newGraphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
+                                newGraphics.DrawImage(myImg, New Rectangle(0, 0, NewX, NewY), New Rectangle(0, 0, myImg.Width, myImg.Height), GraphicsUnit.Pixel)
+                                ' Clean up
+                                newGraphics.Dispose()
+                        End Select
 
-                    ' Save resize pic in destination directory
-                    ' Für jpg Bilder
-                    Dim FullPathDestinationFile As String = pathDestinationPictures & currentFileInfoSource.Name
-                    ' The target is plain concatenation, so pathDestinationPictures must end with
-                    ' a path separator. The source name is kept, extension included, although the
-                    ' content is always JPEG, and an existing file of that name is replaced.
-                    myImgRect.Save(FullPathDestinationFile, myEncoder, myEncoderParameters)
-
-                    myImgRect.Dispose()
-                    ' A Bitmap loaded from a file keeps that file open until it is disposed.
-                    myImg.Dispose()
+                        ' Save resize pic in destination directory
+                        ' Für jpg Bilder
+                        Dim FullPathDestinationFile As String = pathDestinationPictures & currentFileInfoSource.Name
+                        ' The target is plain concatenation, so pathDestinationPictures must end with
+                        ' a path separator. The source name is kept, extension included, although the
+                        ' content is always JPEG, and an existing file of that name is replaced.
+                        myImgRect.Save(FullPathDestinationFile, myEncoder, myEncoderParameters)
+                    Finally
+                        ' Auch nach einem Fehler freigeben, sonst bleiben Quelldatei und GDI-Handles belegt.
+                        If newGraphics IsNot Nothing Then newGraphics.Dispose()
+                        If myImgRect IsNot Nothing Then myImgRect.Dispose()
+                        ' A Bitmap loaded from a file keeps that file open until it is disposed.
+                        myImg.Dispose()
+                    End Try
 
                     clsBasic.nThumbs += 1
 
@@ -115,64 +121,70 @@ Public Class ThumbnailGenerator
                     Dim currentFileInfoSource = New System.IO.FileInfo(pathFile)
                     ' Quellbild laden
                     myImg = New Bitmap(pathFile)
+                    myImgRect = Nothing
+                    Dim newGraphics As Graphics = Nothing
+                    Try
 
-                    'Nur vertikale oder horizontale ?
+                        'Nur vertikale oder horizontale ?
 
-                    If myImg.Width > myImg.Height Then
-                        ' Crops the centred square of the shorter edge, e.g. 1000x600 gives X =
-                        ' 200 and a 600x600 square. A .5 offset is rounded to even, so 601x600
-                        ' gives X = 0 and 603x600 gives X = 2.
-                        X = ((myImg.Width - myImg.Height) / 2)
-                        Y = 0
-                        W = myImg.Height
-                        H = myImg.Height
-                    Else
-                        X = 0
-                        Y = ((myImg.Height - myImg.Width) / 2)
-                        W = myImg.Width
-                        H = myImg.Width
-                    End If
+                        If myImg.Width > myImg.Height Then
+                            ' Crops the centred square of the shorter edge, e.g. 1000x600 gives X =
+                            ' 200 and a 600x600 square. A .5 offset is rounded to even, so 601x600
+                            ' gives X = 0 and 603x600 gives X = 2.
+                            X = ((myImg.Width - myImg.Height) / 2)
+                            Y = 0
+                            W = myImg.Height
+                            H = myImg.Height
+                        Else
+                            X = 0
+                            Y = ((myImg.Height - myImg.Width) / 2)
+                            W = myImg.Width
+                            H = myImg.Width
+                        End If
 
-                    ' Neues Bild anlegen
-                    myImgRect = New Bitmap(maxLateralLength, maxLateralLength)
+                        ' Neues Bild anlegen
+                        myImgRect = New Bitmap(maxLateralLength, maxLateralLength)
 
-                    Dim newGraphics As Graphics = Graphics.FromImage(myImgRect)
+                        newGraphics = Graphics.FromImage(myImgRect)
 
-                    Select Case Skalierung
-                        Case 0
-                            ' Skaliere das Bild mit Interpolierungs-Typ
-                            newGraphics.InterpolationMode = Drawing2D.InterpolationMode.Bilinear
-                            newGraphics.DrawImage(myImg, New Rectangle(0, 0, maxLateralLength, maxLateralLength), New Rectangle(X, Y, W, H), GraphicsUnit.Pixel)
-                            ' Clean up
-                            newGraphics.Dispose()
-                        Case 1
-                            ' Skaliere das Bild mit Interpolierungs-Typ
-                            newGraphics.InterpolationMode = Drawing2D.InterpolationMode.Bicubic
-                            newGraphics.DrawImage(myImg, New Rectangle(0, 0, maxLateralLength, maxLateralLength), New Rectangle(X, Y, W, H), GraphicsUnit.Pixel)
-                            ' Clean up
-                            newGraphics.Dispose()
-                        Case 2
-                            ' Skaliere das Bild mit Interpolierungs-Typ
-                            newGraphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBilinear
-                            newGraphics.DrawImage(myImg, New Rectangle(0, 0, maxLateralLength, maxLateralLength), New Rectangle(X, Y, W, H), GraphicsUnit.Pixel)
-                            ' Clean up
-                            newGraphics.Dispose()
-                        Case 3
-                            ' Skaliere das Bild mit Interpolierungs-Typ
-                            newGraphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
-                            newGraphics.DrawImage(myImg, New Rectangle(0, 0, maxLateralLength, maxLateralLength), New Rectangle(X, Y, W, H), GraphicsUnit.Pixel)
-                            ' Clean up
-                            newGraphics.Dispose()
-                    End Select
+                        Select Case Skalierung
+                            Case 0
+                                ' Skaliere das Bild mit Interpolierungs-Typ
+                                newGraphics.InterpolationMode = Drawing2D.InterpolationMode.Bilinear
+                                newGraphics.DrawImage(myImg, New Rectangle(0, 0, maxLateralLength, maxLateralLength), New Rectangle(X, Y, W, H), GraphicsUnit.Pixel)
+                                ' Clean up
+                                newGraphics.Dispose()
+                            Case 1
+                                ' Skaliere das Bild mit Interpolierungs-Typ
+                                newGraphics.InterpolationMode = Drawing2D.InterpolationMode.Bicubic
+                                newGraphics.DrawImage(myImg, New Rectangle(0, 0, maxLateralLength, maxLateralLength), New Rectangle(X, Y, W, H), GraphicsUnit.Pixel)
+                                ' Clean up
+                                newGraphics.Dispose()
+                            Case 2
+                                ' Skaliere das Bild mit Interpolierungs-Typ
+                                newGraphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBilinear
+                                newGraphics.DrawImage(myImg, New Rectangle(0, 0, maxLateralLength, maxLateralLength), New Rectangle(X, Y, W, H), GraphicsUnit.Pixel)
+                                ' Clean up
+                                newGraphics.Dispose()
+                            Case 3
+                                ' Skaliere das Bild mit Interpolierungs-Typ
+                                newGraphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
+                                newGraphics.DrawImage(myImg, New Rectangle(0, 0, maxLateralLength, maxLateralLength), New Rectangle(X, Y, W, H), GraphicsUnit.Pixel)
+                                ' Clean up
+                                newGraphics.Dispose()
+                        End Select
 
-                    ' Save resize pic in destination directory
-                    ' Für jpg Bilder
+                        ' Save resize pic in destination directory
+                        ' Für jpg Bilder
 
-                    Dim FullPathDestinationFile As String = pathDestinationPictures & currentFileInfoSource.Name
-                    myImgRect.Save(FullPathDestinationFile, myEncoder, myEncoderParameters)
-
-                    myImgRect.Dispose()
-                    myImg.Dispose()
+                        Dim FullPathDestinationFile As String = pathDestinationPictures & currentFileInfoSource.Name
+                        myImgRect.Save(FullPathDestinationFile, myEncoder, myEncoderParameters)
+                    Finally
+                        ' Auch nach einem Fehler freigeben, sonst bleiben Quelldatei und GDI-Handles belegt.
+                        If newGraphics IsNot Nothing Then newGraphics.Dispose()
+                        If myImgRect IsNot Nothing Then myImgRect.Dispose()
+                        myImg.Dispose()
+                    End Try
 
                     clsBasic.nThumbs += 1
                 Next pathFile
