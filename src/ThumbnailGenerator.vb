@@ -10,7 +10,6 @@ Public Class ThumbnailGenerator
         Dim NewY As Integer
         Dim myEncoder As System.Drawing.Imaging.ImageCodecInfo
         Dim myEncoderParameters As System.Drawing.Imaging.EncoderParameters
-        Dim FormatT = FormatThumbs
         ' Jpeg image encoder (keine Transparenz möglich)
         myEncoder = GetEncoder("image/jpeg")
 
@@ -27,7 +26,7 @@ Public Class ThumbnailGenerator
 
         ' Only "Rechteck" and "Quadrat" do anything. Any other value writes no file and leaves
         ' nThumbs at 0.
-        Select Case FormatT
+        Select Case FormatThumbs
             Case "Rechteck"
                 'Rechteckiges Vorschaubild erzeugen, max. Kante = maxLateral. Seitenverhältniss bleibt erhalten.
                 filesOfSource = System.IO.Directory.GetFiles(pathSourcePictures, searchPattern)
