@@ -106,16 +106,16 @@ Public Class Form1
 
     Private Sub btnOpenSourceFolderBrowser_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOpenSourceFolderBrowser.Click
 
-        Dim vr As New FolderBrowserDialog
+        Dim folderBrowser As New FolderBrowserDialog
 
-        vr.Description = "Bitte das Quellverzeichnis auswählen ..."
-        vr.ShowNewFolderButton = True
-        vr.SelectedPath = My.Computer.FileSystem.SpecialDirectories.Desktop
+        folderBrowser.Description = "Bitte das Quellverzeichnis auswählen ..."
+        folderBrowser.ShowNewFolderButton = True
+        folderBrowser.SelectedPath = My.Computer.FileSystem.SpecialDirectories.Desktop
 
-        If vr.ShowDialog() = DialogResult.OK Then
-            txtSourceFolder.Text = vr.SelectedPath & IO.Path.DirectorySeparatorChar
+        If folderBrowser.ShowDialog() = DialogResult.OK Then
+            txtSourceFolder.Text = folderBrowser.SelectedPath & IO.Path.DirectorySeparatorChar
             ' Picking a source always resets the target to its Thumbnails subfolder.
-            txtDestinationFolder.Text = vr.SelectedPath & IO.Path.DirectorySeparatorChar & "Thumbnails" & IO.Path.DirectorySeparatorChar
+            txtDestinationFolder.Text = folderBrowser.SelectedPath & IO.Path.DirectorySeparatorChar & "Thumbnails" & IO.Path.DirectorySeparatorChar
         End If
 
     End Sub
